@@ -24,6 +24,7 @@ Partial Class Form1
         Me.lblDriver = New System.Windows.Forms.Label
         Me.lblManual = New System.Windows.Forms.Label
         Me.lblExit = New System.Windows.Forms.Label
+        Me.lnkClick = New System.Windows.Forms.LinkLabel
         Me.SuspendLayout()
         '
         'lblGuide
@@ -78,6 +79,17 @@ Partial Class Form1
         Me.lblExit.Text = "Exit"
         Me.lblExit.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
+        'lnkClick
+        '
+        Me.lnkClick.AutoSize = True
+        Me.lnkClick.BackColor = System.Drawing.Color.Transparent
+        Me.lnkClick.Location = New System.Drawing.Point(12, 431)
+        Me.lnkClick.Name = "lnkClick"
+        Me.lnkClick.Size = New System.Drawing.Size(160, 13)
+        Me.lnkClick.TabIndex = 4
+        Me.lnkClick.TabStop = True
+        Me.lnkClick.Text = "http://www.galmebex.example/"
+        '
         'Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -85,6 +97,7 @@ Partial Class Form1
         Me.BackgroundImage = CType(resources.GetObject("$this.BackgroundImage"), System.Drawing.Image)
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ClientSize = New System.Drawing.Size(632, 453)
+        Me.Controls.Add(Me.lnkClick)
         Me.Controls.Add(Me.lblExit)
         Me.Controls.Add(Me.lblManual)
         Me.Controls.Add(Me.lblDriver)
@@ -102,5 +115,6 @@ Partial Class Form1
     Friend WithEvents lblDriver As System.Windows.Forms.Label
     Friend WithEvents lblManual As System.Windows.Forms.Label
     Friend WithEvents lblExit As System.Windows.Forms.Label
+    Friend WithEvents lnkClick As System.Windows.Forms.LinkLabel
 
 End Class
