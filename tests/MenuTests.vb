@@ -21,12 +21,11 @@ Public Class MenuTests
     ' Another working directory, on the PATH, that holds recording stand-ins for the reader and the browser.
     Private Shared ReadOnly Elsewhere As String = Path.Combine(Path.GetTempPath(), "cdmenu-elsewhere")
 
-    Public Sub New()
+    Shared Sub New()
         Directory.CreateDirectory(Elsewhere)
         For Each program In {Path.Combine(Elsewhere, "AcroRd32.exe"), Path.Combine(Elsewhere, "IExplore.exe"), Path.Combine(MenuFolder, "Setup.exe")}
             File.WriteAllText(program, "#!/bin/sh" & vbLf & "printf '%s\n' ""$0"" ""$@"" > ""$0.tmp"" && mv ""$0.tmp"" ""$0.log""" & vbLf)
             Process.Start("chmod", "+x """ & program & """").WaitForExit()
-            File.Delete(program & ".log")
         Next
         Environment.CurrentDirectory = Elsewhere
         Environment.SetEnvironmentVariable("PATH", Elsewhere & Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
@@ -39,8 +38,9 @@ Public Class MenuTests
 
     ' Clicks the control and returns the arguments that the program it starts received.
     Private Shared Function Started(ByVal program As String, ByVal control As Control, ByVal raiser As String, ByVal e As EventArgs) As String()
-        Raise(control, raiser, e)
         Dim log = program & ".log"
+        File.Delete(log)
+        Raise(control, raiser, e)
         Dim deadline = DateTime.Now.AddSeconds(20)
         Do Until File.Exists(log) OrElse DateTime.Now > deadline
             Threading.Thread.Sleep(50)
